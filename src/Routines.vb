@@ -208,7 +208,7 @@ Module Routines
                                     Dr.Item("UserMAC") = sString.Trim
                                     sString = ""
                                 End If
-                                DT.Rows.Add(Dr)
+                                DT.Rows.Add(Dr.ItemArray)
                             Next
                         End If
                     Else
@@ -264,7 +264,7 @@ Module Routines
                                 sString = Mid(sString, InStr(sString, ",", CompareMethod.Binary) + 1)
                                 Dr.Item("TxCount") = Val(Left(sString, InStr(sString, ")", CompareMethod.Binary) - 1))
                                 sString = Mid(sString, InStr(sString, ")", CompareMethod.Binary) + 1)
-                                DT.Rows.Add(Dr)
+                                DT.Rows.Add(Dr.ItemArray)
                             Next
                         End If
                     Else
@@ -452,7 +452,7 @@ Module Routines
                                 sString = Mid(sString, InStr(sString, ",", CompareMethod.Binary) + 1)
                                 Dr.Item("Status") = Left(sString, InStr(sString, ")", CompareMethod.Binary) - 1)
                                 sString = Mid(sString, InStr(sString, ")", CompareMethod.Binary) + 1)
-                                DT.Rows.Add(Dr)
+                                DT.Rows.Add(Dr.ItemArray)
                             Next
                         End If
                     Else
