@@ -205,7 +205,7 @@ Module Routines
                                     Dr.Item("UserMAC") = Left(sString, InStr(sString, ")", CompareMethod.Binary) - 1)
                                     sString = Mid(sString, InStr(sString, ")", CompareMethod.Binary) + 1)
                                 Else
-                                    Dr.Item("UserMAC") = sString.Trim
+                                    Dr.Item("UserMAC") = sString.Trim.TrimEnd(")"c)
                                     sString = ""
                                 End If
                                 DT.Rows.Add(Dr.ItemArray)
@@ -486,6 +486,7 @@ Module Routines
             End Select
 
         Catch ex As Exception
+            System.Diagnostics.Trace.TraceError(ex.ToString)
         End Try
         Try
             DatAdapter.Dispose()

@@ -56,8 +56,7 @@ Public Class FillLogTests
         Assert.Equal("00:90:E8:00:00:01", ds.Boot(0).HostMAC)
         Assert.Equal("GW1|00:90:E8:00:00:01|5 days 03:22:11|Lobby|100|200|0|1|300|400|2|3|500|600|4|5", Fields(ds.SyslogInfo(0)))
         Assert.Equal("GW1|00:90:E8:00:00:01|admin|192.168.1.10|1", Fields(ds.Manager(0)))
-        ' The last wireless entry keeps its closing parenthesis: FillLog takes the rest of the line there.
-        Assert.Equal({"GW1|00:90:E8:00:00:01|2|1|2|||54M|00:11:22:33:44:66", "GW1|00:90:E8:00:00:01|2|1|2|||11M|00:11:22:33:44:77)"},
+        Assert.Equal({"GW1|00:90:E8:00:00:01|2|1|2|||54M|00:11:22:33:44:66", "GW1|00:90:E8:00:00:01|2|1|2|||11M|00:11:22:33:44:77"},
                      EachRow(ds.Wireless))
         Assert.Equal({"GW1|00:90:E8:00:00:01|Free|2|1|2|alice|10.0.0.5|00:11:22:33:44:55|LAN|" & New Date(year, 6, 15, 7, 0, 0).ToString() & "|100|200",
                       "GW1|00:90:E8:00:00:01|Free|2|1|2|bob|10.0.0.6|00:11:22:33:44:56|WLAN|" & New Date(year, 6, 15, 7, 30, 0).ToString() & "|300|400"},
