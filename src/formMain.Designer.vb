@@ -26,7 +26,7 @@ Partial Class formMain
         Me.Label1 = New System.Windows.Forms.Label()
         Me.picLogo = New System.Windows.Forms.PictureBox()
         Me.lblVersione = New System.Windows.Forms.Label()
-        Me.TcpListening = New System.ComponentModel.BackgroundWorker()
+        Me.UdpListening = New System.ComponentModel.BackgroundWorker()
         CType(Me.picLogo, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -76,7 +76,7 @@ Partial Class formMain
         Me.lblVersione.TabIndex = 3
         Me.lblVersione.Text = "Versione 1.0.0.0"
         '
-        'TcpListening
+        'UdpListening
         '
         '
         'formMain
@@ -105,5 +105,5 @@ Partial Class formMain
     Friend WithEvents cmdOk As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents lblVersione As System.Windows.Forms.Label
-    Friend WithEvents TcpListening As System.ComponentModel.BackgroundWorker
+    Friend WithEvents UdpListening As System.ComponentModel.BackgroundWorker
 End Class

@@ -30,7 +30,7 @@ Public Class formMain
         End If
 
         ' Listening starts in demo and full mode alike.
-        TcpListening.RunWorkerAsync()
+        UdpListening.RunWorkerAsync()
 
     End Sub
 
@@ -72,7 +72,7 @@ Public Class formMain
 
     End Function
 
-    Private Sub TcpListening_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles TcpListening.DoWork
+    Private Sub UdpListening_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles UdpListening.DoWork
 
         Call ListenForSyslogs()
 

@@ -53,7 +53,7 @@ Public Class FormMainTests
                 End Sub
             typist.Start()
             form.Show()
-            PumpUntil(Function() form.TcpListening.IsBusy)
+            PumpUntil(Function() form.UdpListening.IsBusy)
         End Using
         Assert.NotNull(dialog)
         Assert.False(dialog.Visible)
@@ -66,7 +66,7 @@ Public Class FormMainTests
         Using form As New formMain()
             form.Show()
             PumpUntil(Function() form.lblVersione.Text = "Versione Demo")
-            Assert.True(form.TcpListening.IsBusy)
+            Assert.True(form.UdpListening.IsBusy)
             PumpUntil(Function() form.WindowState = FormWindowState.Minimized)
             Assert.DoesNotContain(Application.OpenForms.OfType(Of formRegistrazione)(), Function(f) f.Visible)
         End Using
