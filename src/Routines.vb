@@ -18,12 +18,11 @@ Module Routines
                 fromIP = objSyslogClient.Address.ToString
                 FillLog(syslogEntry, fromIP)
                 syslogEntry = ""
-            Catch ex2 As Exception
+            Catch ex As Exception
             End Try
         Loop
     End Sub
     Public Sub FillLog(ByVal sSyslog As String, ByVal sFromIp As String)
-        Dim ConPathStr As String = My.Application.Info.DirectoryPath
         Dim DatAdapter As New OleDb.OleDbDataAdapter
         Dim StrProductAccess As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source = " & My.Application.Info.DirectoryPath & "\Resources\AccessLog.mdb;"
         Dim ConProductAccess As New OleDb.OleDbConnection(StrProductAccess)
@@ -33,8 +32,8 @@ Module Routines
             Dim i As Long
             Dim DT As DataTable
             Dim sComando As String
-            Dim StartNr2 As Long
-            Dim EndNr2 As Long
+            Dim StartNr As Long
+            Dim EndNr As Long
             Dim nrUsers As Long
             Dim sString As String
             Dim dInfoDate As DateTime
@@ -185,16 +184,16 @@ Module Routines
                         nrUsers = Val(Left(sString, InStr(sString, ",", CompareMethod.Binary) - 1))
                         Dr.Item("NrUsers") = nrUsers
                         sString = Mid(sString, InStr(sString, ",", CompareMethod.Binary) + 1)
-                        StartNr2 = Val(Left(sString, InStr(sString, ",", CompareMethod.Binary) - 1))
-                        Dr.Item("StartNr") = StartNr2
+                        StartNr = Val(Left(sString, InStr(sString, ",", CompareMethod.Binary) - 1))
+                        Dr.Item("StartNr") = StartNr
                         sString = Mid(sString, InStr(sString, ",", CompareMethod.Binary) + 1)
-                        EndNr2 = Val(Left(sString, InStr(sString, ")", CompareMethod.Binary) - 1))
-                        Dr.Item("EndNr") = EndNr2
+                        EndNr = Val(Left(sString, InStr(sString, ")", CompareMethod.Binary) - 1))
+                        Dr.Item("EndNr") = EndNr
                         sString = Mid(sString, InStr(sString, ")", CompareMethod.Binary) + 1)
                         If nrUsers = 0 Then
                             DT.Rows.Add(Dr)
                         Else
-                            For i = StartNr2 To EndNr2
+                            For i = StartNr To EndNr
                                 sString = Trim(sString)
                                 If Left(sString, 1) = "(" Then sString = Mid(sString, 2)
                                 If InStr(sString, ",", CompareMethod.Binary) > 0 Then
@@ -238,16 +237,16 @@ Module Routines
                         nrUsers = Val(Left(sString, InStr(sString, ",", CompareMethod.Binary) - 1))
                         Dr.Item("NrUsers") = nrUsers
                         sString = Mid(sString, InStr(sString, ",", CompareMethod.Binary) + 1)
-                        StartNr2 = Val(Left(sString, InStr(sString, ",", CompareMethod.Binary) - 1))
-                        Dr.Item("StartNr") = StartNr2
+                        StartNr = Val(Left(sString, InStr(sString, ",", CompareMethod.Binary) - 1))
+                        Dr.Item("StartNr") = StartNr
                         sString = Mid(sString, InStr(sString, ",", CompareMethod.Binary) + 1)
-                        EndNr2 = Val(Left(sString, InStr(sString, ")", CompareMethod.Binary) - 1))
-                        Dr.Item("EndNr") = EndNr2
+                        EndNr = Val(Left(sString, InStr(sString, ")", CompareMethod.Binary) - 1))
+                        Dr.Item("EndNr") = EndNr
                         sString = Mid(sString, InStr(sString, ")", CompareMethod.Binary) + 1)
                         If nrUsers = 0 Then
                             DT.Rows.Add(Dr)
                         Else
-                            For i = StartNr2 To EndNr2
+                            For i = StartNr To EndNr
                                 sString = Trim(sString)
                                 If Left(sString, 1) = "(" Then sString = Mid(sString, 2)
                                 Dr.Item("UserName") = Left(sString, InStr(sString, ",", CompareMethod.Binary) - 1)
@@ -436,16 +435,16 @@ Module Routines
                         DeviceNr = Val(Left(sString, InStr(sString, ",", CompareMethod.Binary) - 1))
                         Dr.Item("DeviceNr") = DeviceNr
                         sString = Mid(sString, InStr(sString, ",", CompareMethod.Binary) + 1)
-                        StartNr2 = Val(Left(sString, InStr(sString, ",", CompareMethod.Binary) - 1))
-                        Dr.Item("StartNr") = StartNr2
+                        StartNr = Val(Left(sString, InStr(sString, ",", CompareMethod.Binary) - 1))
+                        Dr.Item("StartNr") = StartNr
                         sString = Mid(sString, InStr(sString, ",", CompareMethod.Binary) + 1)
-                        EndNr2 = Val(Left(sString, InStr(sString, ")", CompareMethod.Binary) - 1))
-                        Dr.Item("EndNr") = EndNr2
+                        EndNr = Val(Left(sString, InStr(sString, ")", CompareMethod.Binary) - 1))
+                        Dr.Item("EndNr") = EndNr
                         sString = Mid(sString, InStr(sString, ")", CompareMethod.Binary) + 1)
                         If DeviceNr = 0 Then
                             DT.Rows.Add(Dr)
                         Else
-                            For i = StartNr2 To EndNr2
+                            For i = StartNr To EndNr
                                 sString = Trim(sString)
                                 If Left(sString, 1) = "(" Then sString = Mid(sString, 2)
                                 Dr.Item("DeviceName") = Left(sString, InStr(sString, ",", CompareMethod.Binary) - 1)
